@@ -73,7 +73,7 @@ Public Class Form1
     End Sub
 
     Private Sub ComeCreareQuestoProgrammaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ComeCreareQuestoProgrammaToolStripMenuItem.Click
-
+        MsgBox("Un Form con tre Label (ore, minuti, secondi), i Button Start, Stop e Azzera e un Timer con Interval 1000: ogni Tick aggiunge un secondo, a 60 secondi un minuto e a 60 minuti un'ora")
     End Sub
 
     Private Sub ProgrammatoDaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ProgrammatoDaToolStripMenuItem.Click
