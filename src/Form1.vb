@@ -94,12 +94,13 @@ Public Class Form1
     Private Sub ColoreDeiTestiToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ColoreDeiTestiToolStripMenuItem.Click
         Dim TestoColore As New ColorDialog
 
-        TestoColore.ShowDialog()
-        Hourlabel.ForeColor = TestoColore.Color
-        Minutelabel.ForeColor = TestoColore.Color
-        secondlabel.ForeColor = TestoColore.Color
-        Label4.ForeColor = TestoColore.Color
-        Label6.ForeColor = TestoColore.Color
+        If TestoColore.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Hourlabel.ForeColor = TestoColore.Color
+            Minutelabel.ForeColor = TestoColore.Color
+            secondlabel.ForeColor = TestoColore.Color
+            Label4.ForeColor = TestoColore.Color
+            Label6.ForeColor = TestoColore.Color
+        End If
 
 
     End Sub

@@ -125,6 +125,10 @@ Public Class Form1Tests
             For Each label In labels
                 label.ForeColor = Drawing.Color.Red
             Next
+            Assert.True(AnswerDialog(form.ColoreDeiTestiToolStripMenuItem, DialogResult.Cancel))
+            For Each label In labels
+                Assert.Equal(Drawing.Color.Red, label.ForeColor)
+            Next
             Assert.True(AnswerDialog(form.ColoreDeiTestiToolStripMenuItem, DialogResult.OK))
             For Each label In labels
                 Assert.NotEqual(Drawing.Color.Red, label.ForeColor)
