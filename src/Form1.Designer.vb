@@ -35,7 +35,7 @@ Partial Class Form1
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.OpzioniToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CambiaColoreDiSfondoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ModificaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ColoreDiSfondoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ColoreDeiTestiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -136,17 +136,17 @@ Partial Class Form1
         '
         'OpzioniToolStripMenuItem
         '
-        Me.OpzioniToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CambiaColoreDiSfondoToolStripMenuItem, Me.InfoToolStripMenuItem})
+        Me.OpzioniToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModificaToolStripMenuItem, Me.InfoToolStripMenuItem})
         Me.OpzioniToolStripMenuItem.Name = "OpzioniToolStripMenuItem"
         Me.OpzioniToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
         Me.OpzioniToolStripMenuItem.Text = "Opzioni"
         '
-        'CambiaColoreDiSfondoToolStripMenuItem
+        'ModificaToolStripMenuItem
         '
-        Me.CambiaColoreDiSfondoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ColoreDiSfondoToolStripMenuItem, Me.ColoreDeiTestiToolStripMenuItem})
-        Me.CambiaColoreDiSfondoToolStripMenuItem.Name = "CambiaColoreDiSfondoToolStripMenuItem"
-        Me.CambiaColoreDiSfondoToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
-        Me.CambiaColoreDiSfondoToolStripMenuItem.Text = "Modifica"
+        Me.ModificaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ColoreDiSfondoToolStripMenuItem, Me.ColoreDeiTestiToolStripMenuItem})
+        Me.ModificaToolStripMenuItem.Name = "ModificaToolStripMenuItem"
+        Me.ModificaToolStripMenuItem.Size = New System.Drawing.Size(121, 22)
+        Me.ModificaToolStripMenuItem.Text = "Modifica"
         '
         'ColoreDiSfondoToolStripMenuItem
         '
@@ -234,7 +234,7 @@ Partial Class Form1
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents OpzioniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CambiaColoreDiSfondoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModificaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComeFunzionaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ComeCreareQuestoProgrammaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -62,7 +62,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub CambiaColoreDiSfondoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CambiaColoreDiSfondoToolStripMenuItem.Click
+    Private Sub ModificaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ModificaToolStripMenuItem.Click
 
 
     End Sub
